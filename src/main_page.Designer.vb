@@ -229,7 +229,7 @@ Partial Class main_page
         '
         Me.Button6.BackColor = System.Drawing.Color.White
         resources.ApplyResources(Me.Button6, "Button6")
-        Me.Button6.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.Button6.ForeColor = System.Drawing.Color.Black
         Me.Button6.Name = "Button6"
         Me.Button6.UseVisualStyleBackColor = False
         '

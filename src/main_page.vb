@@ -160,7 +160,7 @@ Public Class main_page
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -r -s ""%homepath%\Start Menu\Programs\Startup\*.*""", "attrib -h -s -r -a /s /d c:\recycler\*.*", "attrib -h -r -s ""C:\Documents and Settings\All Users\Start Menu\Programs\Startup""\*.* ", "attrib -h -r -s %homepath%\Documents\*.* ", "attrib -h -s -r ""C:\Program  Files\Windows Common Files\*.*"""))
         '16.03.2013'
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -s -r ""C:\Program  Files\Windows Alerter\*.exe""", "attrib -h -r -s C:\TMP\*.*", "attrib -h -r -s %systemroot%\SCVVHSOT.exe", "attrib -h -r -s d:\autorun.*", "attrib -h -r -s e:\autorun.*"))
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2}  ", "attrib -h -r -s c:\winshell\*.*", "attrib -h -r -s %systemroot%\system32\regsvr.exe", "attrib -h -r -s %temp%\""service google.exe"""))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2}  ", "attrib -h -r -s c:\winshell\*.*", "attrib -h -r -s %systemroot%\system32\regsvr.exe", "attrib -h -r -s ""%temp%\service google.exe"""))
         ' Within one cmd line the attrib calls finish before the del calls, which matters because
         ' del does not match hidden or system files.
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} & {5} & {6} ", "attrib -h -s -r ""%homepath%\Application Data\CryptoNote\*.*""", "attrib -h -s -r ""%homepath%\Application Data\Images\*.*""", "attrib -h -s -r ""%homepath%\Application Data\monero\*.*""", "del /F /q ""%homepath%\Application Data\CryptoNote\*.*""", "del /F /s /q ""%homepath%\Application Data\Images\*.*""", "del /F /s /q ""%homepath%\Application Data\monero\*.*""", "del /F ""%homepath%\Application Data\CryptoNote\*.*"""))
@@ -172,9 +172,9 @@ Public Class main_page
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /F ""%homepath%\Start Menu\Programs\Startup\*.vbs""", "del /F ""%homepath%\Start Menu\Programs\Startup\*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\7a6ae*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\svch*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\SCVH*.exe"""))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /F %systemroot%\regsvr.exe", "del /F /Q C:\recycler\*.*", "del /F ""%homepath%\My Documents\SCV*.exe""", "del /F ""C:\Program  Files\Windows Common Files\Commgr.exe""", "del /F ""C:\Program  Files\Windows Alerter\WinAlert.exe"""))
         '16.03.2013'
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /f c:\tmp\TrustedInstaller.exe", "rmdir /S /Q %Temp%\par*", "rmdir /S /Q C:\recycler", "rmdir C:\""Program  Files""", "rmdir c:\winshell"))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /f c:\tmp\TrustedInstaller.exe", "rmdir /S /Q %Temp%\par*", "rmdir /S /Q C:\recycler", "rmdir ""C:\Program  Files""", "rmdir c:\winshell"))
         ' STEP 3. Delete virus files original of dropped by their replicas'
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3}", "attrib -h -s %TEMP%\*.vbs", "del %TEMP%\*.vbs /f /s /q", "del /f /s /q %temp%\""service google.exe""", "del /f /q %homepath%\""Start Menu\Programs\Startup\*.vbs"""))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3}", "attrib -h -s %TEMP%\*.vbs", "del %TEMP%\*.vbs /f /s /q", "del /f /s /q ""%temp%\service google.exe""", "del /f /q ""%homepath%\Start Menu\Programs\Startup\*.vbs"""))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4}", "del /f /q C:\Photo\photo.exe", "del /f /q C:\ProgramData\system32.exe", "del C:\ProgramData\Application\*.* /f /s /q", "del /f /s /q %homepath%\AppData\Roaming\regsvr.exe", "del /f /q ""%homepath%\\AppData\Roaming\Microsoft\Windows\Start Menu\Programs\photo.exe"""))
         ' With no backslash after the letter, each name resolves in that drive's current
         ' directory. Drives D: to H: are tried whether they exist or not; a missing one only fails
