@@ -1,0 +1,54 @@
+Public Class FileDeleterTests
+
+    ''' <summary>Makes folder with the files, opens File_deleter from the main window and chooses folder with Open Folder.</summary>
+    Private Function OpenFolder(ByVal folder As String, ByVal ParamArray files As String()) As AutorunShortcutUSB_Virus_Remover.File_deleter
+        Directory.CreateDirectory(folder)
+        For Each name As String In files
+            File.WriteAllText(Path.Combine(folder, name), "")
+        Next
+        App.main_page.Show()
+        App.main_page.Button3.PerformClick()
+        Dim deleter = App.File_deleter
+        deleter.FolderBrowserDialog1.SelectedPath = folder
+        Assert.Equal(1, AnswerModals(Sub() deleter.Button_no_icon.PerformClick()))
+        Return deleter
+    End Function
+
+    <Fact>
+    Public Sub OpenFolderListsFullPathsAndBrowseWithIconListsTheFiles()
+        Using work As New WorkFolder()
+            Dim folder As String = Path.Combine(work.Root, "chosen")
+            Dim deleter = OpenFolder(folder, "a.txt", "b.log")
+            Assert.Equal({Path.Combine(folder, "a.txt"), Path.Combine(folder, "b.log")}, deleter.Fileslistbox.Items.Cast(Of String)())
+
+            deleter.Button_with_icon.PerformClick()
+            Assert.Equal({"a.txt", "b.log"}, deleter.ListView1.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSelectedFileConfirmsDeletesItAndRelists()
+        Using work As New WorkFolder()
+            Dim folder As String = Path.Combine(work.Root, "chosen")
+            Dim deleter = OpenFolder(folder, "a.txt", "b.log")
+            deleter.Fileslistbox.SelectedItem = Path.Combine(folder, "a.txt")
+
+            Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
+            Assert.False(File.Exists(Path.Combine(folder, "a.txt")))
+            Assert.Equal({Path.Combine(folder, "b.log")}, deleter.Fileslistbox.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeleteWithNothingOrAnInstructionLineSelectedSaysSo()
+        Using work As New WorkFolder()
+            App.main_page.Show()
+            App.main_page.Button3.PerformClick()
+            Dim deleter = App.File_deleter
+            Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
+            deleter.Fileslistbox.SelectedIndex = 0
+            Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
+            Assert.Equal(4, deleter.Fileslistbox.Items.Count)
+        End Using
+    End Sub
+End Class
