@@ -37,8 +37,8 @@ Public Class WorkFolder
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
+        For Each form As Reflection.PropertyInfo In App.GetType().GetProperties()
+            form.SetValue(App, Nothing)
         Next
         Environment.CurrentDirectory = oldDirectory
         Environment.SetEnvironmentVariable("PATH", oldPath)
