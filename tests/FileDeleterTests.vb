@@ -1,14 +1,19 @@
 Public Class FileDeleterTests
 
-    ''' <summary>Makes folder with the files, opens File_deleter from the main window and chooses folder with Open Folder.</summary>
+    ''' <summary>Opens File_deleter from the main window's File Deleter button.</summary>
+    Private Function OpenFileDeleter() As AutorunShortcutUSB_Virus_Remover.File_deleter
+        App.main_page.Show()
+        App.main_page.Button3.PerformClick()
+        Return App.File_deleter
+    End Function
+
+    ''' <summary>Makes folder with the files, opens File_deleter and chooses folder with Open Folder.</summary>
     Private Function OpenFolder(ByVal folder As String, ByVal ParamArray files As String()) As AutorunShortcutUSB_Virus_Remover.File_deleter
         Directory.CreateDirectory(folder)
         For Each name As String In files
             File.WriteAllText(Path.Combine(folder, name), "")
         Next
-        App.main_page.Show()
-        App.main_page.Button3.PerformClick()
-        Dim deleter = App.File_deleter
+        Dim deleter = OpenFileDeleter()
         deleter.FolderBrowserDialog1.SelectedPath = folder
         Assert.Equal(1, AnswerModals(Sub() deleter.Button_no_icon.PerformClick()))
         Return deleter
@@ -42,9 +47,7 @@ Public Class FileDeleterTests
     <Fact>
     Public Sub DeleteWithNothingOrAnInstructionLineSelectedSaysSo()
         Using work As New WorkFolder()
-            App.main_page.Show()
-            App.main_page.Button3.PerformClick()
-            Dim deleter = App.File_deleter
+            Dim deleter = OpenFileDeleter()
             Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
             deleter.Fileslistbox.SelectedIndex = 0
             Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
