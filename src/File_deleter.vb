@@ -56,6 +56,7 @@ Public Class File_deleter
             ListView1.Scrollable = True
             ListView1.EndUpdate()
         Catch ex As Exception
+            ListView1.EndUpdate()
             MsgBox("Please select a folder", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -88,6 +89,7 @@ Public Class File_deleter
             ' folder is still the one shown.
             ListFiles(FolderBrowserDialog1.SelectedPath)
         Catch ex As Exception
+            MsgBox("Could not delete:" & vbCrLf & selectedFilestr & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         End Try
     End Sub
 

@@ -8,6 +8,7 @@ Public Class Taskmgr
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ListView1.Items.Clear()
+        ImgList.Images.Clear()
         ' The list view shows only processes whose icon can be read; the list box shows every
         ' name.
         Call listviewprocess()
@@ -48,9 +49,12 @@ Public Class Taskmgr
         Try
 
 
+            ' Read once, since each refresh below clears the selection; with nothing selected,
+            ' ToString throws and the Catch reports it.
+            Dim selectedName As String = ListBox1.SelectedItem.ToString()
             For Each oProcess As Process In Process.GetProcesses()
                 ' Processes are matched by name, not id, since the list box holds names only.
-                If oProcess.ProcessName = ListBox1.SelectedItem Then
+                If oProcess.ProcessName = selectedName Then
                     oProcess.Kill()
                     Button1_Click(sender, New EventArgs)
                 End If
@@ -66,17 +70,19 @@ Public Class Taskmgr
         Try
 
 
-            ' SelectedItems(0) throws when no row is selected, which leaves the loop for the
-            ' Catch.
+            ' Read once, since each refresh below empties the list view. SelectedItems(0) throws
+            ' when no row is selected, which goes to the Catch.
+            Dim selectedName As String = ListView1.SelectedItems(0).Text
             For Each p As Process In Process.GetProcesses 'process for each
                 'terminate the selected listview item
-                If p.ProcessName = ListView1.SelectedItems(0).Text Then
+                If p.ProcessName = selectedName Then
                     p.Kill()
                     Button1_Click(sender, New EventArgs)
                 End If
             Next p
-        Catch ex As Exception
             MsgBox("Succesfully Terminated The Selected Process", MsgBoxStyle.Information)
+        Catch ex As Exception
+            MsgBox("The operation could not be completed", MsgBoxStyle.Critical)
         End Try
     End Sub
 

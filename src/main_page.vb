@@ -145,7 +145,8 @@ Public Class main_page
         ' STEP 1. Attempt to suspend or kill standard Windows or virus runaway processes
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "taskkill /F /T /IM Photo.exe", "taskkill  /F /T /IM wuauclt.exe", "taskkill  /F /T /IM REGSVR.EXE", "taskkill  /F /T /IM suchost..exe", "taskkill  /F /T /IM ""svchost..exe"""))
         ' Each Process.Start returns without waiting, so these cmd batches run side by side and
-        ' finish in no fixed order. Inside one batch "&" runs every command even when an earlier
+        ' finish in no fixed order; only the attrib batches are waited for, because del does not
+        ' match hidden or system files. Inside one batch "&" runs every command even when an earlier
         ' one fails, and doubled quotes reach cmd as quotes, so names with spaces stay whole.
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "taskkill /F /T /IM scvshosts.exe", "taskkill  /F /T /IM SCVHSOT.exe", "taskkill  /F /T /IM SCVVHSOT.exe", "taskkill  /F /T /IM mswin32.exe", "taskkill  /F /T /IM ""New Folder.exe"""))
         ' String.Format fills {0} to {3} from the four names in order; a placeholder with no
@@ -156,18 +157,18 @@ Public Class main_page
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "taskkill /F /T /IM wmiprvse.exe", "taskkill  /F /T /IM TrustedInstaller.exe", "taskkill  /F /T /IM cryptonote.exe", "taskkill  /F /T /IM images.exe", "taskkill  /F /T /IM monero.scr"))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} ", "taskkill  /F /T /IM ""service google.exe""", "taskkill /F /T /IM system32.exe", "taskkill /F /T /IM WinSeven.exe", "taskkill /F /T /IM lssass.exe"))
         ' STEP 2. Unhide or unlock free or share permissions to registrate inf. file or related system files
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -r -s %systemroot%\system32\blastclnnn.exe", "attrib -h -r -s %systemroot%\autorun.ini", "attrib -h -r -s %systemroot%\SCVHSOT.exe", "attrib -h -r -s %systemroot%\regsvr.exe", "attrib -h -r -s mshta.exe"))
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -r -s ""%homepath%\Start Menu\Programs\Startup\*.*""", "attrib -h -s -r -a /s /d c:\recycler\*.*", "attrib -h -r -s ""C:\Documents and Settings\All Users\Start Menu\Programs\Startup""\*.* ", "attrib -h -r -s %homepath%\Documents\*.* ", "attrib -h -s -r ""C:\Program  Files\Windows Common Files\*.*"""))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -r -s %systemroot%\system32\blastclnnn.exe", "attrib -h -r -s %systemroot%\autorun.ini", "attrib -h -r -s %systemroot%\SCVHSOT.exe", "attrib -h -r -s %systemroot%\regsvr.exe", "attrib -h -r -s %systemroot%\system32\mshta.exe")).WaitForExit()
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -r -s ""%homepath%\Start Menu\Programs\Startup\*.*""", "attrib -h -s -r -a /s /d c:\recycler\*.*", "attrib -h -r -s ""C:\Documents and Settings\All Users\Start Menu\Programs\Startup""\*.* ", "attrib -h -r -s %homepath%\Documents\*.* ", "attrib -h -s -r ""C:\Program  Files\Windows Common Files\*.*""")).WaitForExit()
         '16.03.2013'
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -s -r ""C:\Program  Files\Windows Alerter\*.exe""", "attrib -h -r -s C:\TMP\*.*", "attrib -h -r -s %systemroot%\SCVVHSOT.exe", "attrib -h -r -s d:\autorun.*", "attrib -h -r -s e:\autorun.*"))
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2}  ", "attrib -h -r -s c:\winshell\*.*", "attrib -h -r -s %systemroot%\system32\regsvr.exe", "attrib -h -r -s ""%temp%\service google.exe"""))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -s -r ""C:\Program  Files\Windows Alerter\*.exe""", "attrib -h -r -s C:\TMP\*.*", "attrib -h -r -s %systemroot%\SCVVHSOT.exe", "attrib -h -r -s d:\autorun.*", "attrib -h -r -s e:\autorun.*")).WaitForExit()
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2}  ", "attrib -h -r -s c:\winshell\*.*", "attrib -h -r -s %systemroot%\system32\regsvr.exe", "attrib -h -r -s ""%temp%\service google.exe""")).WaitForExit()
         ' Within one cmd line the attrib calls finish before the del calls, which matters because
         ' del does not match hidden or system files.
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} & {5} & {6} ", "attrib -h -s -r ""%homepath%\Application Data\CryptoNote\*.*""", "attrib -h -s -r ""%homepath%\Application Data\Images\*.*""", "attrib -h -s -r ""%homepath%\Application Data\monero\*.*""", "del /F /q ""%homepath%\Application Data\CryptoNote\*.*""", "del /F /s /q ""%homepath%\Application Data\Images\*.*""", "del /F /s /q ""%homepath%\Application Data\monero\*.*""", "del /F ""%homepath%\Application Data\CryptoNote\*.*"""))
         ' %homepath% carries no drive letter, so these paths resolve on the current drive of the
         ' cmd process.
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -s C:\ProgramData\system32.exe", "attrib -h -s C:\ProgramData\Application\*.*", "attrib -h -s %homepath%\AppData\Roaming\regsvr.exe", "attrib -h -r -s ""%homepath%\AppData\Roaming\Microsoft\Windows\Start Menu\Programs\photo.exe""", "attrib -h -r -s %homepath%\AppData\Roaming\lssass.exe"))
-        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} & {5} ", "del /F %systemroot%\SCVVHSOT.exe", "del /F %systemroot%\SCVHSOT.exe", "del /F c:\autorun.exe", "attrib -h -r -s hinhem.scr", "del /F %systemroot%\hinhem.scr", "del /F /q %homepath%\AppData\Roaming\lssass.exe"))
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "attrib -h -s C:\ProgramData\system32.exe", "attrib -h -s C:\ProgramData\Application\*.*", "attrib -h -s %homepath%\AppData\Roaming\regsvr.exe", "attrib -h -r -s ""%homepath%\AppData\Roaming\Microsoft\Windows\Start Menu\Programs\photo.exe""", "attrib -h -r -s %homepath%\AppData\Roaming\lssass.exe")).WaitForExit()
+        Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} & {5} ", "del /F %systemroot%\SCVVHSOT.exe", "del /F %systemroot%\SCVHSOT.exe", "del /F c:\autorun.exe", "attrib -h -r -s %systemroot%\hinhem.scr", "del /F %systemroot%\hinhem.scr", "del /F /q %homepath%\AppData\Roaming\lssass.exe"))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3}  ", "del /F %systemroot%\system32\mshta.exe", "del /F %systemroot%\system32\regsvr.exe", "del /F %systemroot%\system32\blastclnnn.exe", "del /F %systemroot%\system32\autorun.ini"))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /F ""%homepath%\Start Menu\Programs\Startup\*.vbs""", "del /F ""%homepath%\Start Menu\Programs\Startup\*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\7a6ae*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\svch*.exe""", "del /F ""%homepath%\Start Menu\Programs\Startup\SCVH*.exe"""))
         Process.Start("cmd", String.Format("/c {0} & {1} & {2} & {3} & {4} ", "del /F %systemroot%\regsvr.exe", "del /F /Q C:\recycler\*.*", "del /F ""%homepath%\My Documents\SCV*.exe""", "del /F ""C:\Program  Files\Windows Common Files\Commgr.exe""", "del /F ""C:\Program  Files\Windows Alerter\WinAlert.exe"""))
@@ -192,11 +193,15 @@ Public Class main_page
         Timer1.Interval = 10
     End Sub
     ''' <summary>
-    ''' Reads the path field, so callers must set it first. Kill takes * and ? wildcards, so one
-    ''' call clears every match in a drive root; when nothing matches it raises an error that the
-    ''' caller's On Error Resume Next steps past.
+    ''' Reads the path field, so callers must set it first. SetAttr takes no wildcards and Kill skips
+    ''' hidden and system files, so every match is set to normal first. Kill takes * and ? wildcards,
+    ''' so one call clears every match in a drive root; when nothing matches it raises an error that
+    ''' the caller's On Error Resume Next steps past.
     ''' </summary>
     Private Sub remover()
+        For Each match As String In IO.Directory.GetFiles(IO.Path.GetDirectoryName(path), IO.Path.GetFileName(path))
+            SetAttr(match, vbNormal)
+        Next
         Kill(path)
         Print(path)
     End Sub

@@ -32,15 +32,20 @@ Public Class FileDeleterTests
     End Sub
 
     <Fact>
-    Public Sub DeleteSelectedFileConfirmsDeletesItAndRelists()
+    Public Sub DeleteSelectedFileConfirmsDeletesItAndRelistsOrSaysItCouldNot()
         Using work As New WorkFolder()
             Dim folder As String = Path.Combine(work.Root, "chosen")
-            Dim deleter = OpenFolder(folder, "a.txt", "b.log")
+            Dim deleter = OpenFolder(folder, "a.txt", "b.log", ".hidden")
             deleter.Fileslistbox.SelectedItem = Path.Combine(folder, "a.txt")
 
             Assert.Equal(1, AnswerModals(Sub() deleter.deleter.PerformClick()))
             Assert.False(File.Exists(Path.Combine(folder, "a.txt")))
-            Assert.Equal({Path.Combine(folder, "b.log")}, deleter.Fileslistbox.Items.Cast(Of String)())
+            Assert.Equal({Path.Combine(folder, ".hidden"), Path.Combine(folder, "b.log")}, deleter.Fileslistbox.Items.Cast(Of String)())
+
+            ' Mono counts a dot file as hidden and Kill skips hidden files, so this delete fails.
+            deleter.Fileslistbox.SelectedItem = Path.Combine(folder, ".hidden")
+            Assert.Equal(2, AnswerModals(Sub() deleter.deleter.PerformClick()))
+            Assert.True(File.Exists(Path.Combine(folder, ".hidden")))
         End Using
     End Sub
 

@@ -21,6 +21,9 @@ Public Class MainWindowTests
                     File.WriteAllText(Path.Combine(work.Root, drive, name.Replace("\", "/")), "")
                 Next
             Next
+            ' A cmd that takes a moment over each batch that starts with attrib: the del batches must
+            ' still come after every attrib batch.
+            File.WriteAllText(Path.Combine(work.Root, "bin", "cmd"), "#!/bin/sh" & vbLf & "[ ""$2"" = attrib ] && sleep 0.3" & vbLf & "echo ""cmd $*"" >> """ & Path.Combine(work.Root, "handed.log") & """" & vbLf)
             App.main_page.Show()
             App.main_page.Button2.PerformClick()
 
@@ -34,6 +37,8 @@ Public Class MainWindowTests
             Assert.True(work.Handed("taskkill /F /T /IM Photo.exe"))
             Assert.True(work.Handed("rmdir C:\Program  Files"))
             Assert.True(work.Handed("del /f /q %homepath%\Start Menu\Programs\Startup\*.vbs"))
+            Dim handed As String() = File.ReadAllLines(Path.Combine(work.Root, "handed.log"))
+            Assert.Equal(5, handed.TakeWhile(Function(line) Not line.StartsWith("cmd /c del")).Count(Function(line) line.StartsWith("cmd /c attrib") AndAlso Not line.Contains(" del ")))
             Assert.Equal(10, App.main_page.ProgressBar1.Value)
             Dim waited As Date = Now.AddSeconds(5)
             While App.main_page.ProgressBar1.Value < 100 AndAlso Now < waited

@@ -11,6 +11,7 @@ Public Class TaskmgrTests
     Public Sub GetProcessListShowsOwnChildAndTheListBoxEndsIt()
         Using work As New WorkFolder()
             Dim child As Process = StartOwnChild(work)
+            Dim twin As Process = Process.Start(child.StartInfo.FileName, "60")
             App.main_page.Show()
             App.main_page.Button4.PerformClick()
             Dim taskmgr = App.Taskmgr
@@ -23,20 +24,28 @@ Public Class TaskmgrTests
             taskmgr.ListBox1.SelectedItem = child.ProcessName
             Assert.Equal(1, AnswerModals(Sub() taskmgr.Button2.PerformClick()))
             Assert.True(child.WaitForExit(5000))
+            Assert.True(twin.WaitForExit(5000))
         End Using
     End Sub
 
     <Fact>
-    Public Sub TheListViewEndsTheSelectedProcess()
+    Public Sub TheListViewEndsTheSelectedProcessAndSaysWhetherItDid()
         Using work As New WorkFolder()
             Dim child As Process = StartOwnChild(work)
+            Dim twin As Process = Process.Start(child.StartInfo.FileName, "60")
             Dim taskmgr = App.Taskmgr
             taskmgr.Show()
             taskmgr.Button1.PerformClick()
             taskmgr.ListView1.Items.Cast(Of ListViewItem)().First(Function(item) item.Text = child.ProcessName).Selected = True
 
-            AnswerModals(Sub() taskmgr.Button3.PerformClick())
+            Dim texts As New List(Of String)
+            AnswerModals(Sub() taskmgr.Button3.PerformClick(), texts)
             Assert.True(child.WaitForExit(5000))
+            Assert.True(twin.WaitForExit(5000))
+
+            taskmgr.ListView1.SelectedItems.Clear()
+            AnswerModals(Sub() taskmgr.Button3.PerformClick(), texts)
+            Assert.Equal({"Succesfully Terminated The Selected Process", "The operation could not be completed"}, texts)
         End Using
     End Sub
 

@@ -54,13 +54,17 @@ Friend Module TestSupport
         End Get
     End Property
 
-    ''' <summary>Runs action, answering OK to every modal box it opens; returns how many it answered.</summary>
-    Public Function AnswerModals(ByVal action As Action) As Integer
+    ''' <summary>
+    ''' Runs action, answering OK to every modal box it opens; returns how many it answered. Given
+    ''' texts, it adds each message box's text (Mono keeps it in the box's msgbox_text field).
+    ''' </summary>
+    Public Function AnswerModals(ByVal action As Action, Optional ByVal texts As List(Of String) = Nothing) As Integer
         Dim answered As Integer = 0
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.Modal Then
+                                           If texts IsNot Nothing Then texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                            f.DialogResult = DialogResult.OK
                                            answered += 1
                                        End If
