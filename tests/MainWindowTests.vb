@@ -23,7 +23,8 @@ Public Class MainWindowTests
             Next
             ' A cmd that takes a moment over each batch that starts with attrib: the del batches must
             ' still come after every attrib batch.
-            File.WriteAllText(Path.Combine(work.Root, "bin", "cmd"), "#!/bin/sh" & vbLf & "[ ""$2"" = attrib ] && sleep 0.3" & vbLf & "echo ""cmd $*"" >> """ & Path.Combine(work.Root, "handed.log") & """" & vbLf)
+            Dim recorder As String = Path.Combine(work.Root, "bin", "cmd")
+            File.WriteAllText(recorder, File.ReadAllText(recorder).Replace("#!/bin/sh" & vbLf, "#!/bin/sh" & vbLf & "[ ""$2"" = attrib ] && sleep 0.3" & vbLf))
             App.main_page.Show()
             App.main_page.Button2.PerformClick()
 
