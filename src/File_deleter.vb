@@ -93,7 +93,7 @@ Public Class File_deleter
         End Try
     End Sub
 
-    Private Sub File_deleter_unload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub File_deleter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -20,7 +20,7 @@ Public Class Taskmgr
     End Sub
 
 
-    Sub Form1_Load(ByVal sender As Object, _
+    Sub Taskmgr_Load(ByVal sender As Object, _
  ByVal e As System.EventArgs) Handles MyBase.Load
         ListView1.Columns.Add("Programs", 200, HorizontalAlignment.Left)
         ListView1.SmallImageList = ImgList

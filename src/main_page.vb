@@ -188,7 +188,7 @@ Public Class main_page
     ''' The first tick waits for the default interval; later ticks come every 10 ms. Increment stops
     ''' at Maximum, so the bar stays full while the timer keeps running.
     ''' </summary>
-    Private Sub Timer11_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ProgressBar1.Increment(10)
         Timer1.Interval = 10
     End Sub
