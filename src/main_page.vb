@@ -222,9 +222,9 @@ Public Class main_page
     End Sub
 
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
-        Dim sth As String
-        sth = "http://www.softpedia.com/get/Antivirus/Removal-Tools/Autorun-lnk-shortcut-etc-usb-virus-remover.shtml"
-        System.Diagnostics.Process.Start(sth)
+        Dim updatePage As String
+        updatePage = "http://www.softpedia.com/get/Antivirus/Removal-Tools/Autorun-lnk-shortcut-etc-usb-virus-remover.shtml"
+        System.Diagnostics.Process.Start(updatePage)
 
     End Sub
 
