@@ -67,7 +67,7 @@ Public Class File_deleter
             Exit Sub
         End If
 
-        Dim selectedFile As Object
+        Dim selectedFile As String
         selectedFile = Fileslistbox.SelectedItem.ToString()
 
         ' Until a folder is listed, the list box holds the instruction lines, which are not paths,
@@ -77,8 +77,7 @@ Public Class File_deleter
             Exit Sub
         End If
 
-        Dim selectedFilestr = CStr(selectedFile)
-        MsgBox("You are going to delete:" & vbCrLf & selectedFilestr)
+        MsgBox("You are going to delete:" & vbCrLf & selectedFile)
 
         Try
             ' Clear read-only, hidden and system attributes first, because a read-only file would
@@ -89,7 +88,7 @@ Public Class File_deleter
             ' folder is still the one shown.
             ListFiles(FolderBrowserDialog1.SelectedPath)
         Catch ex As Exception
-            MsgBox("Could not delete:" & vbCrLf & selectedFilestr & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+            MsgBox("Could not delete:" & vbCrLf & selectedFile & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
         End Try
     End Sub
 
